@@ -26,7 +26,7 @@ Class I2Tparm
     End Sub
 
     Private Sub cmdAbout_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdAbout.Click
-        frmAbout.Show()
+        frmHelp.Show()
     End Sub
 
     Private Sub cmdFT_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdFT.Click

@@ -54,7 +54,7 @@ Friend Class frmInputFile
 
     Private Sub cmdAbout_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdAbout.Click
 
-        frmAbout.Show()
+        frmHelp.Show()
 
     End Sub
 

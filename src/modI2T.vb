@@ -9,7 +9,7 @@ Imports System.Math
 ''' Shared state for all forms. The point arrays run from index 0 to 3000. The reader fills them
 ''' from index 1, so at most 3000 points fit and index 0 stays unused.
 ''' </summary>
-Public Module modI2T
+Partial Public Module modI2T
 
 #Region " variables "
 
