@@ -136,7 +136,7 @@ None:
 
         For i = s To 1 Step -1
 
-            c = Mid(f, i, s)
+            c = Mid(f, i, 1)
 
             If c = "." Then
 
@@ -183,7 +183,7 @@ None:
 
         For i = s To 1 Step -1
 
-            d = Mid(f, i, s)
+            d = Mid(f, i, 1)
 
             If d = "/" Then
                 nl = i - s
@@ -229,7 +229,7 @@ None:
         ' The counter is the module-level i, not a local.
         For i = s To 1 Step -1
 
-            d = Mid(f, i, s)
+            d = Mid(f, i, 1)
 
             If d = "/" Then
 
