@@ -2,7 +2,6 @@
 ' i2t_vb.bat: "cmd.exe /C <name>" (or /K, the same here) reads <name>.bat from the current folder
 ' and carries out its lines: "prompt ..." (nothing to do), cd "<folder>" and "<program>" (run it
 ' and wait). "\" in a path is taken as "/".
-Imports System.IO
 
 Module Program
 

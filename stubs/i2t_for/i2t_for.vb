@@ -4,8 +4,6 @@
 ' with M = 1 (step) or sin(pi*Q/Qmax)/(pi*Q/Qmax) (Lorch), and writes "r T(r)" lines to the
 ' output file, with i2t_for.log and i2t_for.err (first value 0 on success, 1 on failure) in the
 ' current folder.
-Imports System.Globalization
-Imports System.IO
 
 Module Program
 
