@@ -218,6 +218,7 @@ Class I2Tparm
     End Sub
 
     Private Sub cmdQuit_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdQuit.Click
+        frmInputFile.Close()
         Close()
     End Sub
 

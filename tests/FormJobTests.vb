@@ -143,4 +143,25 @@ Public Class FormJobTests
         Assert.True(done.IsDisposed)
     End Sub
 
+    ' Quit on any window closes the input window, the main form, and so ends the program.
+    <Theory>
+    <InlineData("frmInputFile")>
+    <InlineData("I2Tparm")>
+    <InlineData("frmFTDone")>
+    Public Sub Quit_OnEachWindow_ClosesTheMainForm(ByVal window As String)
+        ifilepath = NewFolder()
+        Dim main As frmInputFile = Forms.frmInputFile
+        main.Show()
+        Dim quitter As Form = main
+        If window <> "frmInputFile" Then
+            main.Hide()
+            quitter = If(window = "I2Tparm", CType(Forms.I2Tparm, Form), Forms.frmFTDone)
+            quitter.Show()
+        End If
+        CType(quitter.Controls("cmdQuit"), Button).PerformClick()
+
+        Assert.True(main.IsDisposed)
+        Assert.True(quitter.IsDisposed)
+    End Sub
+
 End Class
