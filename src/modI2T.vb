@@ -185,7 +185,7 @@ None:
 
             d = Mid(f, i, 1)
 
-            If d = "/" Then
+            If d = "/" Or d = "\" Then
                 nl = i - s
                 out = Mid(f, i + 1, s)
                 DelFilePath = out
@@ -231,7 +231,7 @@ None:
 
             d = Mid(f, i, 1)
 
-            If d = "/" Then
+            If d = "/" Or d = "\" Then
 
                 nl = i - 1
                 out = Mid(f, 1, i)

@@ -34,6 +34,7 @@ Public Class ModuleRulesTests
     <Theory>
     <InlineData("/tmp/data/sample.dat", "sample.dat", "sample", "/tmp/data/")>
     <InlineData("/tmp/data/run.1.dat", "run.1.dat", "run.1", "/tmp/data/")>
+    <InlineData("C:\data\sample.dat", "sample.dat", "sample", "C:\data\")>
     <InlineData("sample", "sample", "sample", "sample")>
     Public Sub PathRules_SplitFolderNameAndExtension(ByVal f As String, ByVal name As String, ByVal stem As String, ByVal folder As String)
         Assert.Equal(name, DelFilePath(f))
