@@ -96,10 +96,11 @@ Class I2Tparm
             txtQmax.Focus()
             Exit Sub
         End If
-        ' Only a warning: there is no Exit Sub, so the run goes on with the requested Qmax. For
-        ' example, Qmax_input 30 and dQ 0.02 give a limit of 30 + 2.001 * 0.02 = 30.04002.
+        ' For example, Qmax_input 30 and dQ 0.02 give a limit of 30 + 2.001 * 0.02 = 30.04002.
         If Qmax > Qmax_input + dQfactor * dQ Then
             MsgBox("Requested Qmax is too high", vbOKOnly, "Error")
+            txtQmax.Focus()
+            Exit Sub
         End If
 
         If rmax <= 0 Then
@@ -184,7 +185,7 @@ Class I2Tparm
             PrintLine(iunit, "prompt $g")
             ' Changing to the data folder runs the program where i2t_vb.par and i2t_for.err are
             ' kept.
-            PrintLine(iunit, "cd " & Chr(34) & CStr(ifilepath) & Chr(34))
+            PrintLine(iunit, "cd /d " & Chr(34) & CStr(ifilepath) & Chr(34))
             PrintLine(iunit, cmd)
             FileClose(iunit)
 

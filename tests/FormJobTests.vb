@@ -114,7 +114,7 @@ Public Class FormJobTests
             "10  ! rmax",
             "0.01  ! delta-r"}, File.ReadAllLines(d & "i2t_vb.par"))
         Dim exeDir As String = Global.I2T.My.Application.Info.DirectoryPath
-        Assert.Equal(New String() {"prompt $g", "cd """ & d & """", """" & exeDir & "\i2t_for.exe"""},
+        Assert.Equal(New String() {"prompt $g", "cd /d """ & d & """", """" & exeDir & "\i2t_for.exe"""},
                      File.ReadAllLines(Path.Combine(exeDir, "i2t_vb.bat")))
         Assert.True(Forms.frmFTDone.Visible)
     End Sub

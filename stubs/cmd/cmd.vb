@@ -1,7 +1,7 @@
 ' Stand-in for Windows' cmd.exe, which does not exist here. It runs only what I2Tparm writes into
 ' i2t_vb.bat: "cmd.exe /C <name>" (or /K, the same here) reads <name>.bat from the current folder
-' and carries out its lines: "prompt ..." (nothing to do), cd "<folder>" and "<program>" (run it
-' and wait). "\" in a path is taken as "/".
+' and carries out its lines: "prompt ..." (nothing to do), cd [/d] "<folder>" and "<program>" (run
+' it and wait). "\" in a path is taken as "/"; there are no drives, so /d changes nothing more.
 
 Module Program
 
@@ -20,7 +20,9 @@ Module Program
             If line = "" OrElse line.StartsWith("prompt ", StringComparison.OrdinalIgnoreCase) Then
                 Continue For
             ElseIf line.StartsWith("cd ", StringComparison.OrdinalIgnoreCase) Then
-                Directory.SetCurrentDirectory(Unquote(line.Substring(3)))
+                Dim folder As String = line.Substring(3).Trim()
+                If folder.StartsWith("/d ", StringComparison.OrdinalIgnoreCase) Then folder = folder.Substring(3)
+                Directory.SetCurrentDirectory(Unquote(folder))
             Else
                 Dim p As Process = Process.Start(New ProcessStartInfo(Unquote(line)) With {.UseShellExecute = False})
                 p.WaitForExit()
