@@ -117,6 +117,7 @@ Friend Class frmInputFile
             one = 3
         Else
             MsgBox("Number of columns not defined", , "Error")
+            Exit Sub
         End If
 
         Dim fn As Short
@@ -126,38 +127,42 @@ Friend Class frmInputFile
         FileOpen(fn, inputfile, OpenMode.Input, OpenAccess.Default, OpenShare.Default, -1)
 
         ' Points go into indices 1 to npts. After the loop npts is one past the last point read,
-        ' hence the decrement below.
+        ' hence the decrement below. Q and ioq grow when a file has more points than they hold.
         npts = 1
 
-        If one = 2 Then
+        Try
+            If one = 2 Then
 
-            Do While Not EOF(fn)
+                Do While Not EOF(fn)
 
-                Input(fn, Q(npts))
-                Input(fn, ioq(npts))
+                    If npts > UBound(Q) Then ReDim Preserve Q(2 * npts), ioq(2 * npts)
+                    Input(fn, Q(npts))
+                    Input(fn, ioq(npts))
 
-                npts = npts + 1
+                    npts = npts + 1
 
-            Loop
+                Loop
 
-        ElseIf one = 3 Then
+            ElseIf one = 3 Then
 
-            Do While Not EOF(fn)
+                Do While Not EOF(fn)
 
-                Input(fn, Q(npts))
-                Input(fn, ioq(npts))
-                ' The third column is read only to move past it, and its value is dropped.
-                Input(fn, errr)
+                    If npts > UBound(Q) Then ReDim Preserve Q(2 * npts), ioq(2 * npts)
+                    Input(fn, Q(npts))
+                    Input(fn, ioq(npts))
+                    ' The third column is read only to move past it, and its value is dropped.
+                    Input(fn, errr)
 
-                npts = npts + 1
+                    npts = npts + 1
 
-            Loop
+                Loop
 
-        End If
+            End If
+        Finally
+            FileClose(fn)
+        End Try
 
         npts = npts - 1
-
-        FileClose(fn)
 
         Qmax_input = Q(npts)
 

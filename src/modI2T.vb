@@ -6,8 +6,8 @@ Imports System.Math
 #End Region
 
 ''' <summary>
-''' Shared state for all forms. The point arrays run from index 0 to 3000. The reader fills them
-''' from index 1, so at most 3000 points fit and index 0 stays unused.
+''' Shared state for all forms. The point arrays run from index 0 to 3000. The reader fills Q and
+''' ioq from index 1, and grows them for a longer file; index 0 stays unused.
 ''' </summary>
 Partial Public Module modI2T
 

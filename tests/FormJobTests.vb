@@ -76,6 +76,22 @@ Public Class FormJobTests
         Assert.True(CType(Forms.I2Tparm.fraDataType.Controls(dataType), RadioButton).Checked)
     End Sub
 
+    ' A file longer than the 3000 points that the arrays first hold is read to its end.
+    <Fact>
+    Public Sub ReadFile_ReadsMoreThan3000Points()
+        Dim d As String = NewFolder()
+        File.WriteAllLines(d & "long.dat", Enumerable.Range(1, 3500).Select(Function(k) k & " 1.5"))
+        inputfile = d & "long.dat"
+
+        Forms.frmInputFile.Show()
+        Forms.frmInputFile.opt2Col.Checked = True
+        Forms.frmInputFile.cmdReadFile.PerformClick()
+
+        Assert.Equal(3500, npts)
+        Assert.Equal(3500.0, Qmax_input)
+        Assert.True(Forms.I2Tparm.Visible)
+    End Sub
+
     <Fact>
     Public Sub SelectNewInput_BringsTheInputWindowBack()
         Dim parms As I2Tparm = Forms.I2Tparm
