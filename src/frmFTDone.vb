@@ -25,7 +25,12 @@ Dim FTok As Short
 			iFN = FreeFile
 			FileOpen(iFN, iFileName, OpenMode.Input)
 			
-			Input(iFN, FTok)
+			Try
+				Input(iFN, FTok)
+			Catch
+				' A file that does not start with a number holds messages: an error.
+				FTok = 1
+			End Try
 			' FileClose takes an array of file numbers, so the one handle is wrapped.
 			ErrArray = New Integer() {iFN}
             FileClose(ErrArray)

@@ -57,6 +57,7 @@ Partial Module modI2T
         ' meanwhile.
         ret = WaitForSingleObject(proc.hProcess, INFINITE)
         ret = CloseHandle(proc.hProcess)
+        ret = CloseHandle(proc.hThread)
 
     End Sub
 

@@ -7,5 +7,6 @@ Public Class myutilities
         pInfo.FileName = "cmd.exe"
         pProcess.StartInfo = pInfo
         pProcess.Start()
+        pProcess.Dispose()
     End Sub
 End Class
