@@ -30,9 +30,7 @@ Class I2Tparm
     End Sub
 
     Private Sub cmdFT_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdFT.Click
-        ' This local hides the shared ihist that Load reads, so the data type chosen here is not
-        ' written back by this method.
-        Dim ihist As Short
+        ' The data type chosen here goes into the shared ihist, which Load reads.
         Dim datatype As String
         Dim iMopt As Short
         Dim latype As String
