@@ -46,7 +46,6 @@ Class I2Tparm
         Dim fnamepar As String
         Dim iunit As Short
         Dim fnamebat As String
-        Dim ctext As String
         Dim ferrfile As String
 
         'Test for data type
@@ -173,8 +172,7 @@ Class I2Tparm
         'Ensure surrounded by quotes
         cmd = Chr(34) & ferr & Chr(34)
         If Not FileExists(ferr) Then
-            ctext = "Missing program: " & ferr
-            MsgBox(ctext, vbOKOnly, "Error")
+            MsgBox("Missing program: " & ferr, vbOKOnly, "Error")
             Exit Sub
         Else
             fnamebat = My.Application.Info.DirectoryPath & "\" & "i2t_vb.bat"
@@ -183,7 +181,7 @@ Class I2Tparm
             PrintLine(iunit, "prompt $g")
             ' Changing to the data folder runs the program where i2t_vb.par and i2t_for.err are
             ' kept.
-            PrintLine(iunit, "cd /d " & Chr(34) & CStr(ifilepath) & Chr(34))
+            PrintLine(iunit, "cd /d " & Chr(34) & ifilepath & Chr(34))
             PrintLine(iunit, cmd)
             FileClose(iunit)
 

@@ -13,7 +13,6 @@ Friend Class frmFTDone
 Dim iFileName As String
 Dim iFN As Short
 Dim FTok As Short
-        Dim ErrArray As Integer()
 
         lblLogFile.Text = "Log file: " & ifilepath & "\i2t_for.log"
 
@@ -31,9 +30,7 @@ Dim FTok As Short
 				' A file that does not start with a number holds messages: an error.
 				FTok = 1
 			End Try
-			' FileClose takes an array of file numbers, so the one handle is wrapped.
-			ErrArray = New Integer() {iFN}
-            FileClose(ErrArray)
+            FileClose(iFN)
 
             If FTok = 0 Then
 				lblIerr.Text = "Fourier transform completed successfully"
