@@ -41,7 +41,7 @@ Class I2Tparm
         Dim deltar As Single
         Dim dQfactor As Single
         Dim rc As Short
-        Dim ferr As String
+        Dim fexe As String
         Dim cmd As String
         Dim fnamepar As String
         Dim iunit As Short
@@ -168,11 +168,11 @@ Class I2Tparm
         ' ----------------------------
 
         'Does the executable file exist?
-        ferr = My.Application.Info.DirectoryPath & "\i2t_for.exe"
+        fexe = My.Application.Info.DirectoryPath & "\i2t_for.exe"
         'Ensure surrounded by quotes
-        cmd = Chr(34) & ferr & Chr(34)
-        If Not FileExists(ferr) Then
-            MsgBox("Missing program: " & ferr, vbOKOnly, "Error")
+        cmd = Chr(34) & fexe & Chr(34)
+        If Not FileExists(fexe) Then
+            MsgBox("Missing program: " & fexe, vbOKOnly, "Error")
             Exit Sub
         Else
             fnamebat = My.Application.Info.DirectoryPath & "\" & "i2t_vb.bat"

@@ -85,7 +85,7 @@ Friend Class frmInputFile
     Private Sub cmdReadFile_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdReadFile.Click
 
 
-        Dim one As Short
+        Dim ncol As Short
         Dim errr As Single
 
         If inputfile = "" Then
@@ -112,9 +112,9 @@ Friend Class frmInputFile
         End If
 
         If opt2Col.Checked Then
-            one = 2
+            ncol = 2
         ElseIf opt3Col.Checked Then
-            one = 3
+            ncol = 3
         Else
             MsgBox("Number of columns not defined", , "Error")
             Exit Sub
@@ -131,7 +131,7 @@ Friend Class frmInputFile
         npts = 1
 
         Try
-            If one = 2 Then
+            If ncol = 2 Then
 
                 Do While Not EOF(fn)
 
@@ -143,7 +143,7 @@ Friend Class frmInputFile
 
                 Loop
 
-            ElseIf one = 3 Then
+            ElseIf ncol = 3 Then
 
                 Do While Not EOF(fn)
 
