@@ -121,13 +121,11 @@ None:
 
         Dim s As Integer
 
-        Dim i1 As String
         Dim c As String
         Dim out As String
 
         Dim b As Boolean
 
-        i1 = ""
         c = ""
         out = ""
 
@@ -146,7 +144,6 @@ None:
 
             End If
 
-            i1 = c
             If b = True Then
                 DelFileExt = out
             Else
@@ -164,20 +161,12 @@ None:
 
 
         Dim s As Integer
-        Dim j1 As String
         Dim d As String
         Dim out As String
         Dim i As Integer
-        Dim nl As Integer
 
-
-        Dim b2 As Boolean
-
-        j1 = ""
         d = ""
         out = ""
-        nl = 0
-        b2 = False
         s = Len(f)
 
 
@@ -186,16 +175,12 @@ None:
             d = Mid(f, i, 1)
 
             If d = "/" Or d = "\" Then
-                nl = i - s
                 out = Mid(f, i + 1, s)
                 DelFilePath = out
                 Exit Function
 
 
             End If
-
-
-            j1 = d
 
         Next i
 
@@ -212,17 +197,11 @@ None:
     Public Function FilePath(ByRef f As String) As String
 
         Dim s As Integer
-        Dim j1 As String
         Dim d As String
         Dim out As String
-        Dim nl As Integer
-        Dim b2 As Boolean
 
-        j1 = ""
         d = ""
         out = ""
-        nl = 0
-        b2 = False
         s = Len(f)
 
 
@@ -233,7 +212,6 @@ None:
 
             If d = "/" Or d = "\" Then
 
-                nl = i - 1
                 out = Mid(f, 1, i)
                 FilePath = out
                 Exit Function
@@ -242,7 +220,6 @@ None:
             End If
 
 
-            j1 = d
         Next i
 
         FilePath = f
